@@ -1,0 +1,8 @@
+''' <summary>
+''' Instruction window opened from the install step's link; layout only.
+''' </summary>
+Public Class PATH_Instructions
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
+
+    End Sub
+End Class
