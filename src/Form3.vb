@@ -12,13 +12,11 @@ Public Class Form3
         With selectInstallFolder
             .SelectedPath = "C:\Desktop"
             Dim result As DialogResult = .ShowDialog()
-            ' On Cancel the box is refilled from the stored location, which replaces any path
-            ' typed by hand.
             If result = Windows.Forms.DialogResult.OK Then
                 installLocation = .SelectedPath
+                ' Setting Text raises TextChanged, which turns Next on or off.
+                installPath.Text = installLocation
             End If
-            ' Setting Text raises TextChanged, which turns Next on or off.
-            installPath.Text = installLocation
         End With
 
     End Sub

@@ -14,7 +14,7 @@ Public Class Form4
         My.Computer.FileSystem.CreateDirectory(installDirectory)
 
         'Copy project folder to install folder
-        My.Computer.FileSystem.CopyDirectory(currentDirectory + "\" + "Files", installDirectory)
+        My.Computer.FileSystem.CopyDirectory(currentDirectory + "\" + "Files", installDirectory, True)
 
         progressBar.Value = 75
 
@@ -37,7 +37,7 @@ Public Class Form4
     End Sub
 
     Private Sub termsAgree_CheckedChanged(sender As Object, e As EventArgs) Handles termsAgree.CheckedChanged
-        If termsAgree.Checked = True Then
+        If termsAgree.Checked = True And nextBtn.Enabled = False Then
             installBtn.Enabled = True
         Else
             installBtn.Enabled = False

@@ -88,12 +88,16 @@ Public Class WizardTests
     <Fact>
     Public Sub InstallCopiesFilesStartsScriptAndLeadsToFinish()
         RB_Chat_Installer.installLocation = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        ' A script left by an earlier install is replaced, not an error.
+        Dim script = Path.Combine(RB_Chat_Installer.installLocation, "RB_Chat", "scripts", "pygameInstall.bat")
+        Directory.CreateDirectory(Path.GetDirectoryName(script))
+        File.WriteAllText(script, "")
         Dim page = Pages.Form4
         page.Show()
         page.termsAgree.Checked = True
         page.installBtn.PerformClick()
 
-        Assert.True(File.Exists(Path.Combine(RB_Chat_Installer.installLocation, "RB_Chat", "scripts", "pygameInstall.bat")))
+        Assert.Equal(File.ReadAllText(Path.Combine("Files", "scripts", "pygameInstall.bat")), File.ReadAllText(script))
         Assert.Equal(100, page.progressBar.Value)
         Assert.False(page.installBtn.Enabled)
         Assert.True(page.nextBtn.Enabled)
